@@ -54,6 +54,10 @@ Public Class Zlatergo
         WebBrowser1.Navigate("http://www.google.com/search?hl=fr&q=" + Uri.EscapeDataString(TextBox2.Text)) 'navigation par TEXTBOX
     End Sub
 
+    Private Sub rechercher_Click(sender As Object, e As EventArgs) Handles rechercher.Click
+        WebBrowser1.Navigate(TextBox1.Text)
+    End Sub
+
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
 
 
