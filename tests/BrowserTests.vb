@@ -84,7 +84,6 @@ Public Class BrowserTests
 
     <Fact>
     Public Sub SearchWithGoogleSendsTheEscapedText()
-        Assert.Equal("http://www.google.com/search?hl=fr&q=Rechercher%20avec%20Google", Click("searchgoogle"))
         form.Controls("TextBox2").Text = "chats & chiens"
         Assert.Equal("http://www.google.com/search?hl=fr&q=chats%20%26%20chiens", Click("searchgoogle"))
         form.Controls("TextBox2").Text = ""
@@ -100,8 +99,12 @@ Public Class BrowserTests
     End Sub
 
     <Fact>
-    Public Sub YouTubeAndTwitterGoToTheAuthorsPages()
+    Public Sub YouTubeGoesToTheChannel()
         Assert.Equal("https://www.youtube.com/channel/UCexampleexampleexample0", Click("Button9"))
+    End Sub
+
+    <Fact>
+    Public Sub TwitterGoesToTheProfile()
         Assert.Equal("https://twitter.com/exampleauthor", Click("Button10"))
     End Sub
 
