@@ -49,8 +49,7 @@ namespace Mono.WebKit
 
         public void Go(string url)
         {
-            url = (url ?? "").Trim();
-            if (url == "") url = "about:blank";
+            if (string.IsNullOrEmpty(url)) url = "about:blank";
             else if (!url.Contains("://") && !url.StartsWith("about:")) url = "http://" + url;
             Start(url, -1);
         }
