@@ -28,7 +28,7 @@ Public Class Zlatergo
 
     End Sub
 
-    Private Sub refresh_Click_1(sender As Object, e As EventArgs) Handles refresh.Click
+    Private Sub refresh_Click(sender As Object, e As EventArgs) Handles refresh.Click
         WebBrowser1.Refresh()
 
     End Sub
